@@ -8,7 +8,7 @@ Namespace PRD1LibNET
 
         Public Event Changed(ByVal sender As Object, ByVal e As EventArgs)
 
-        Private ReadOnly lblTexto As New Label With {.AutoSize = False, .TextAlign = ContentAlignment.MiddleLeft}
+        Private ReadOnly lblTexto As New Label With {.AutoSize = True}
         Private WithEvents cboItens As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList}
         Private ReadOnly mlItens As New List(Of Object)
         Private msDisplayMember As String = ""
@@ -17,7 +17,7 @@ Namespace PRD1LibNET
         Private miLeftControl As Integer = 100
 
         Public Sub New()
-            Controls.AddRange(New Control() {lblTexto, cboItens})
+            Controls.AddRange(New Control() {cboItens, lblTexto})
         End Sub
 
         Public Property AceitaAcentos As Boolean
@@ -159,14 +159,15 @@ Namespace PRD1LibNET
         End Sub
 
         Public Sub Clear()
+            ListIndex = -1
             mlItens.Clear()
             Recarrega()
         End Sub
 
         Private Function TextoDe(ByVal oItem As Object) As String
             If TypeOf oItem Is String Then Return CStr(oItem).Split(New String() {ColDelim}, StringSplitOptions.None)(0)
-            If msDisplayMember = "" OrElse oItem Is Nothing Then Return CStr(oItem)
-            Return CStr(CallByName(oItem, msDisplayMember, CallType.Get))
+            If msDisplayMember = "" Then Return Convert.ToString(oItem)
+            Return Convert.ToString(CallByName(oItem, msDisplayMember, CallType.Get))
         End Function
 
         Private Function ValorDe(ByVal oItem As Object) As Object
@@ -203,7 +204,7 @@ Namespace PRD1LibNET
 
         Protected Overrides Sub OnLayout(ByVal e As LayoutEventArgs)
             MyBase.OnLayout(e)
-            lblTexto.SetBounds(0, 0, miLeftControl, Height)
+            lblTexto.Location = New Point(0, Math.Max((Height - lblTexto.Height) \ 2, 0))
             cboItens.SetBounds(miLeftControl, 0, Math.Max(Width - miLeftControl, 10), Height)
         End Sub
 

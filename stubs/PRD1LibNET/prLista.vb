@@ -268,7 +268,7 @@ Namespace PRD1LibNET
                     Dim oLinha As DataGridViewRow = grdLista.Rows(grdLista.Rows.Add())
                     oLinha.Tag = oRegistro
                     For Each oColuna As ColunaED In Colunas
-                        oLinha.Cells(oColuna.Name).Value = ValorColuna(oRegistro, oColuna)
+                        oLinha.Cells(oColuna.Name).Value = FormataData(ValorColuna(oRegistro, oColuna), oColuna.Tag)
                     Next
                 Next
             End If
@@ -293,6 +293,25 @@ Namespace PRD1LibNET
                 sTexto &= If(i Mod 2 = 1, CStr(LeCaminho(oRegistro, aPartes(i))), aPartes(i))
             Next
             Return sTexto
+        End Function
+
+        ''' <summary>
+        ''' In the date columns a date kept as YYYYMMDD (followed, in a DateTime column, by the time
+        ''' as HHMMSS) shows as dd/MM/yyyy [HH:mm:ss], and zero as empty.
+        ''' </summary>
+        Private Shared Function FormataData(ByVal oValor As Object, ByVal eTag As BaseColunaED.enTypeTag) As Object
+            Dim sValor As String = Convert.ToString(oValor)
+            Dim dtData As Date
+
+            Select Case eTag
+                Case BaseColunaED.enTypeTag.Date, BaseColunaED.enTypeTag.ApenasData, BaseColunaED.enTypeTag.ttfData, BaseColunaED.enTypeTag.DateTime
+                    If sValor = "0" Then Return ""
+                    If sValor.Length >= 8 AndAlso Date.TryParseExact(sValor.Substring(0, 8), "yyyyMMdd", Nothing, Globalization.DateTimeStyles.None, dtData) Then
+                        If sValor.Length = 8 Then Return dtData.ToString("dd/MM/yyyy")
+                        Return dtData.ToString("dd/MM/yyyy") & " " & Format(CInt(sValor.Substring(8)), "00:00:00")
+                    End If
+            End Select
+            Return oValor
         End Function
 
         Private Shared Function LeCaminho(ByVal oRegistro As Object, ByVal sCaminho As String) As Object

@@ -12,14 +12,14 @@ Namespace PRD1LibNET
             inteiro
         End Enum
 
-        Private ReadOnly lblTexto As New Label With {.AutoSize = False, .TextAlign = ContentAlignment.MiddleLeft}
+        Private ReadOnly lblTexto As New Label With {.AutoSize = True}
         Private ReadOnly txtTexto As New TextBox
         Private ReadOnly mtbTexto As New MaskedTextBox With {.Visible = False}
         Private mbComMascara As Boolean
         Private miLeftControl As Integer = 100
 
         Public Sub New()
-            Controls.AddRange(New Control() {lblTexto, txtTexto, mtbTexto})
+            Controls.AddRange(New Control() {txtTexto, mtbTexto, lblTexto})
         End Sub
 
         Public Property AceitaAcentos As Boolean
@@ -168,7 +168,7 @@ Namespace PRD1LibNET
 
         Protected Overrides Sub OnLayout(ByVal e As LayoutEventArgs)
             MyBase.OnLayout(e)
-            lblTexto.SetBounds(0, 0, miLeftControl, Height)
+            lblTexto.Location = New Point(0, Math.Max((Height - lblTexto.Height) \ 2, 0))
             txtTexto.SetBounds(miLeftControl, 0, Math.Max(Width - miLeftControl, 10), Height)
             mtbTexto.SetBounds(miLeftControl, 0, Math.Max(Width - miLeftControl, 10), Height)
         End Sub
