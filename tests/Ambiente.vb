@@ -13,6 +13,10 @@ Public MustInherit Class Ambiente
     Protected ReadOnly oGeral As Geral
 
     Protected Sub New()
+        ' The program has one UI thread; the tests run on several. A WinForms context bound to
+        ' another test's thread would hold the service replies, so none is installed.
+        WindowsFormsSynchronizationContext.AutoInstall = False
+        Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
         Globalization.CultureInfo.DefaultThreadCurrentCulture = New Globalization.CultureInfo("pt-BR")
         Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.DefaultThreadCurrentCulture
 
