@@ -16,6 +16,7 @@ Namespace PRD1LibNET
         Private ReadOnly txtTexto As New TextBox
         Private ReadOnly mtbTexto As New MaskedTextBox With {.Visible = False}
         Private mbComMascara As Boolean
+        Private miMaxLenght As Integer
         Private miLeftControl As Integer = 100
 
         Public Sub New()
@@ -83,9 +84,10 @@ Namespace PRD1LibNET
 
         Public Property MaxLenght As Integer
             Get
-                Return txtTexto.MaxLength
+                Return miMaxLenght
             End Get
             Set(ByVal value As Integer)
+                miMaxLenght = value
                 txtTexto.MaxLength = If(value > 0, value, 32767)
             End Set
         End Property
