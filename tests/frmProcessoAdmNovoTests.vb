@@ -23,7 +23,7 @@ Public Class frmProcessoAdmNovoTests
     ''' <summary>
     ''' Answers the next credenciado search: looks for sNome and takes the first found.
     ''' </summary>
-    Private Shared Sub EscolherCredenciado(ByVal sNome As String)
+    Friend Shared Sub EscolherCredenciado(ByVal sNome As String)
         AoAbrir(Of PRCAFLIB.frmPesquisaCredenciado)(
             Sub(p)
                 Todos(p).OfType(Of TextBox).First.Text = sNome
