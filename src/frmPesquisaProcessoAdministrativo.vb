@@ -8,15 +8,7 @@ Public Class frmPesquisaProcessoAdministrativo
 
 #Region "Methods"
 
-    Private Sub frmPesquisaProcessoAdministrativo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        Try
-            Localizar()
-        Catch ex As Exception
-            PRD1LibNET.CFunGen.TrataErro(ex)
-        End Try
-    End Sub
-
-    Private Sub btnLocalizar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnLocalizar.Click
+    Private Sub btnLocalizar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load, btnLocalizar.Click
         Try
             Localizar()
         Catch ex As Exception

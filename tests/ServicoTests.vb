@@ -7,7 +7,7 @@ Imports TELNONIX.CafCredenciadoWS
 Public Class ServicoTests
     Inherits Ambiente
 
-    Private Shared Function ClienteMotivos() As CafMotivoCancProcAdmRNImplClient
+    Friend Shared Function ClienteMotivos() As CafMotivoCancProcAdmRNImplClient
         Dim oClient As New CafMotivoCancProcAdmRNImplClient(PRCAFLIB.CCafGen.GetBind(), PRCAFLIB.CCafGen.GetEndpointAddress("CafMotivoCancProcAdm"))
         PRCAFLIB.CCafGen.gSubSetaDadosSessao(oClient)
         Return oClient

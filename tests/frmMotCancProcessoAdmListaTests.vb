@@ -14,9 +14,7 @@ Public Class frmMotCancProcessoAdmListaTests
     End Sub
 
     Private Shared Function DescricoesNoServidor() As String()
-        Dim oClient As New CafMotivoCancProcAdmRNImplClient(PRCAFLIB.CCafGen.GetBind(), PRCAFLIB.CCafGen.GetEndpointAddress("CafMotivoCancProcAdm"))
-        PRCAFLIB.CCafGen.gSubSetaDadosSessao(oClient)
-        Return oClient.lista(New motivoCancProcAdmED, New propriedadesLista).Select(Function(m) m.descricao).OrderBy(Function(s) s).ToArray
+        Return ServicoTests.ClienteMotivos().lista(New motivoCancProcAdmED, New propriedadesLista).Select(Function(m) m.descricao).OrderBy(Function(s) s).ToArray
     End Function
 
     <Fact>
