@@ -9,6 +9,8 @@ Module Programa
                                                {"mnuProcessoAdministrativo", "Processo Administrativo"}}
 
     Sub Main()
+        ' Under Mono the WCF client finishes its reply through this context, on the UI thread blocked in the call
+        WindowsFormsSynchronizationContext.AutoInstall = False
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
         Application.EnableVisualStyles()
 
