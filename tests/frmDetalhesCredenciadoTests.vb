@@ -78,16 +78,16 @@ Public Class frmDetalhesCredenciadoTests
     Public Sub DetalhesDaListaDoProcessoAbreOCredenciadoSelecionado()
         Dim oProcAdmED As PRCAFLIB.CafProcessoAdministrativoWS.processoAdministrativoED = frmProcessoAdmNovoTests.Consulta(1)
         Dim lNomes As New List(Of String)
+        Dim oLerNome As Action(Of frmDetalhesCredenciado) = Sub(d)
+                                                               lNomes.Add(DirectCast(d.pnlControl.Controls(0), ucInfCadastrais).txtNome.Text)
+                                                               d.Close()
+                                                           End Sub
         AoAbrir(Of frmProcessoAdmNovo)(
             Sub(f)
                 Selecionar(f.prLista, 0, 1)
                 Clicar(f.prLista, "btnDetalhes")
                 Selecionar(f.prLista, 1)
-                AoAbrir(Of frmDetalhesCredenciado)(
-                    Sub(d)
-                        lNomes.Add(DirectCast(d.pnlControl.Controls(0), ucInfCadastrais).txtNome.Text)
-                        d.Close()
-                    End Sub)
+                AoAbrir(Of frmDetalhesCredenciado)(oLerNome)
                 Clicar(f.prLista, "btnDetalhes")
                 Clicar(f.prOK, "btnCancelar")
             End Sub)
@@ -96,11 +96,7 @@ Public Class frmDetalhesCredenciadoTests
         oGeral.AbrirDetalhesProcAdm(1)
         Dim oConsulta As frmProcessoAdmConsulta = Application.OpenForms.OfType(Of frmProcessoAdmConsulta).Single
         Selecionar(oConsulta.prLista, 0)
-        AoAbrir(Of frmDetalhesCredenciado)(
-            Sub(d)
-                lNomes.Add(DirectCast(d.pnlControl.Controls(0), ucInfCadastrais).txtNome.Text)
-                d.Close()
-            End Sub)
+        AoAbrir(Of frmDetalhesCredenciado)(oLerNome)
         Clicar(oConsulta.prLista, "btnDetalhes")
 
         Assert.Equal({"Selecione apenas um credenciado."}, Mensagens)
