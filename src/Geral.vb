@@ -129,6 +129,7 @@ Public Class Geral
             ' Without this flag the serializer omits the number, and the service receives no key.
             oProcAdmED.nroIntProcessoAdmSpecified = True
             oProcAdmED = oProcessoAdmWS.consulta(oProcAdmED)
+            oProcessoAdmWS.Close()
 
             ' The fetched record goes through the other overload, so both paths open the same
             ' form.

@@ -117,6 +117,7 @@ Module Modulo
             oMotCancProcAdm = New CafMotivoCancProcAdmWS.motivoCancProcAdmED()
 
             aMotCancProcAdm = x.lista(oMotCancProcAdm, oPropriedades)
+            x.Close()
             If Not aMotCancProcAdm Is Nothing Then
                 If aMotCancProcAdm.Length > 0 Then
                     lMotCancProcAdm = New List(Of CafMotivoCancProcAdmWS.motivoCancProcAdmED)

@@ -40,6 +40,7 @@ Public Class frmDetalhesCredenciado
             End If
             ' The reply replaces the request object, so later views get the full record.
             moCafCredED = oCafCredRN.consulta(moCafCredED)
+            oCafCredRN.Close()
 
             AbrirUcInfCadastrais()
             If (Not ucAberto Is Nothing) Then
@@ -118,6 +119,7 @@ Public Class frmDetalhesCredenciado
                     oCredenProfissionalED.k205UfDocIdent = moCredenED.k205UfDocIdent
                     moLstPenalidadeED = oProfRN.listaPenalidadesCredenciadoProfissional(oCredenProfissionalED)
                 End If
+                oProfRN.Close()
             End If
             mbPesquisouPenalidades = True
             ucAberto = New ucInfCadastrais(moCafCredED, moLstPenalidadeED)

@@ -195,10 +195,10 @@ Public Class frmProcessoAdmNovo
     Private Sub prOK_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles prOK.OKClick
 
         Try
-            moProcAdmED = ValidaCampos()
+            Dim oProcAdmED As processoAdministrativoED = ValidaCampos()
 
             ' Nothing means a field failed and the user has already been warned.
-            If Not moProcAdmED Is Nothing Then
+            If Not oProcAdmED Is Nothing Then
 
                 Dim oClient As CafProcessoAdministrativoRNImplClient = New CafProcessoAdministrativoRNImplClient(PRCAFLIB.CCafGen.GetBind(), PRCAFLIB.CCafGen.GetEndpointAddress("CafProcessoAdministrativo"))
                 ' Session data goes on the client before either service call.
@@ -208,15 +208,16 @@ Public Class frmProcessoAdmNovo
 
                     ' The record returned by the service replaces the local one, and that is what
                     ' the caller receives.
-                    moProcAdmED = oClient.inclui(moProcAdmED)
+                    moProcAdmED = oClient.inclui(oProcAdmED)
                     goGeral.FunGen.Aviso("Processo Administrativo incluído com sucesso!", Nothing)
 
                 Else
 
-                    moProcAdmED = oClient.alteraProcessoAdministrativo(moProcAdmED)
+                    moProcAdmED = oClient.alteraProcessoAdministrativo(oProcAdmED)
                     goGeral.FunGen.Aviso("Processo Administrativo alterado com sucesso!", Nothing)
 
                 End If
+                oClient.Close()
 
                 ' Reached only after the service call returned; a failure goes to TrataErro and
                 ' the form stays open.
@@ -241,9 +242,12 @@ Public Class frmProcessoAdmNovo
             If msFuncao = "I" Then
                 oProcAdmED = New processoAdministrativoED
             Else
-                ' In edit mode the loaded record is reused, so any field not assigned below keeps
-                ' the value it already had.
-                oProcAdmED = moProcAdmED
+                ' In edit mode a copy of the loaded record is used, so any field not assigned below
+                ' keeps the value it already had, and the caller's record changes only on a save.
+                Dim oCopia As New Xml.Serialization.XmlSerializer(GetType(processoAdministrativoED))
+                Dim oXml As New IO.StringWriter
+                oCopia.Serialize(oXml, moProcAdmED)
+                oProcAdmED = DirectCast(oCopia.Deserialize(New IO.StringReader(oXml.ToString)), processoAdministrativoED)
             End If
 
             'COD PROCESSO
@@ -380,6 +384,12 @@ Public Class frmProcessoAdmNovo
                 oProcAdmED.nroProtocolo = CLng(Me.txtNroProtocolo.Text)
                 oProcAdmED.nroProtocoloSpecified = True
 
+            Else
+                ' No type: an edited record drops the protocol it had.
+                oProcAdmED.codGddTipoProtocolo = 0
+                oProcAdmED.codGddTipoProtocoloSpecified = False
+                oProcAdmED.nroProtocolo = 0
+                oProcAdmED.nroProtocoloSpecified = False
             End If
 
             'CORREGEDOR

@@ -102,13 +102,36 @@ Public Class frmProcessoAdmNovoTests
             Sub(f)
                 aMostrados = {f.cboCorregedor.Value, f.cboCorregedor.SelectedItem.nome, f.cboTipoProtocolo.Value, f.txtNroProtocolo.TextMask}
                 f.txtNroPortaria.Text = "999"
+                f.txtNroProtocolo.Text = ""
+                Clicar(f.prOK, "btnOK")
                 Clicar(f.prOK, "btnCancelar")
             End Sub)
 
         Assert.False(New frmProcessoAdmNovo().CarregarForm(oProcAdmED, "A"))
         Assert.Equal(New Object() {9, "ROBERTO ALVES NUNES", "2", "123456/2025"}, aMostrados)
+        Assert.Equal({"Campo Nº Protocolo é obrigatório quando Tipo Protocolo for informado."}, Mensagens)
         Assert.Same(oOriginal, oProcAdmED)
+        Assert.Equal(15, oProcAdmED.nroPortaria)
+        Assert.NotNull(oProcAdmED.credenciadoCafLista(0).credenciadoGidED)
         Assert.Equal(15, Consulta(2).nroPortaria)
+    End Sub
+
+    <Fact>
+    Public Sub EditarProcesso_SalvaDepoisDeUmAvisoESemTipoDeProtocoloGravaSemProtocolo()
+        AoAbrir(Of frmProcessoAdmNovo)(
+            Sub(f)
+                f.txtNroPortaria.Text = ""
+                Clicar(f.prOK, "btnOK")
+                f.txtNroPortaria.Text = "101"
+                f.cboTipoProtocolo.ListIndex = 0
+                Clicar(f.prOK, "btnOK")
+                Clicar(f.prOK, "btnCancelar")
+            End Sub)
+
+        Assert.True(New frmProcessoAdmNovo().CarregarForm(Consulta(1), "A"))
+        Assert.Equal({"O campo Nº Portaria deve ser informado.", "Processo Administrativo alterado com sucesso!"}, Mensagens)
+        Dim oSalvo As processoAdministrativoED = Consulta(1)
+        Assert.Equal({0L, 0L}, {CLng(oSalvo.codGddTipoProtocolo), oSalvo.nroProtocolo})
     End Sub
 
     <Fact>
