@@ -40,7 +40,6 @@ Public Class Geral
         Dim lPerm As Boolean = True
 
         If Logado() = False Then
-            sNomeMenu = sNomeMenu
             lPerm = False
 
         Else

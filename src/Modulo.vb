@@ -91,7 +91,7 @@ Module Modulo
     ''' </summary>
     Public Sub MontarComboMotivoCancelamentoProcessoAdm(ByVal oCombo As PRD1LibNET.prCombo, ByVal b1aLinhaEmBranco As Boolean)
 
-        Dim x As CafMotivoCancProcAdmWS.CafMotivoCancProcAdmRNImplClient
+        Dim oMotCancProcAdmWS As CafMotivoCancProcAdmWS.CafMotivoCancProcAdmRNImplClient
         Dim oPropriedades As CafMotivoCancProcAdmWS.propriedadesLista
         Dim oMotCancProcAdm As CafMotivoCancProcAdmWS.motivoCancProcAdmED
         Dim aMotCancProcAdm As CafMotivoCancProcAdmWS.motivoCancProcAdmED()
@@ -102,11 +102,11 @@ Module Modulo
             ' entry as well.
             oCombo.Clear()
 
-            x = New CafMotivoCancProcAdmWS.CafMotivoCancProcAdmRNImplClient(PRCAFLIB.CCafGen.GetBind(), _
+            oMotCancProcAdmWS = New CafMotivoCancProcAdmWS.CafMotivoCancProcAdmRNImplClient(PRCAFLIB.CCafGen.GetBind(), _
              PRCAFLIB.CCafGen.GetEndpointAddress("CafMotivoCancProcAdm"))
 
             ' Applied to the client before the service call, as in Geral.AbrirDetalhesProcAdm.
-            PRCAFLIB.CCafGen.gSubSetaDadosSessao(x)
+            PRCAFLIB.CCafGen.gSubSetaDadosSessao(oMotCancProcAdmWS)
 
             oPropriedades = New CafMotivoCancProcAdmWS.propriedadesLista()
             oPropriedades.ordenacao = New CafMotivoCancProcAdmWS.ordem(0) {}
@@ -116,8 +116,8 @@ Module Modulo
 
             oMotCancProcAdm = New CafMotivoCancProcAdmWS.motivoCancProcAdmED()
 
-            aMotCancProcAdm = x.lista(oMotCancProcAdm, oPropriedades)
-            x.Close()
+            aMotCancProcAdm = oMotCancProcAdmWS.lista(oMotCancProcAdm, oPropriedades)
+            oMotCancProcAdmWS.Close()
             If Not aMotCancProcAdm Is Nothing Then
                 If aMotCancProcAdm.Length > 0 Then
                     lMotCancProcAdm = New List(Of CafMotivoCancProcAdmWS.motivoCancProcAdmED)

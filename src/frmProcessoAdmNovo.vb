@@ -131,10 +131,10 @@ Public Class frmProcessoAdmNovo
             Select Case texto
                 Case "btnNovo"
 
-                    Dim oFornecedor As PRCAFLIB.frmPesquisaCredenciado = New PRCAFLIB.frmPesquisaCredenciado
+                    Dim oPesquisaCredenciado As PRCAFLIB.frmPesquisaCredenciado = New PRCAFLIB.frmPesquisaCredenciado
 
                     Dim oFiscalizacaoED As fiscalizacaoED = _
-                        oFornecedor.CarregaForm(PRCAFLIB.frmPesquisaCredenciado.enTipoPesquisaProfissional.TODOS)
+                        oPesquisaCredenciado.CarregaForm(PRCAFLIB.frmPesquisaCredenciado.enTipoPesquisaProfissional.TODOS)
 
                     ' Nothing from the search leaves the list unchanged.
                     If Not oFiscalizacaoED Is Nothing Then

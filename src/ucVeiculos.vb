@@ -10,18 +10,16 @@ Public Class ucVeiculos
         InitializeComponent()
         Try
             ' A Nothing or empty array leaves that table with no rows.
-            If oCafCredenED.credenciadoGidED.veiculosVinculados Is Nothing = False = True Then
+            If oCafCredenED.credenciadoGidED.veiculosVinculados Is Nothing = False Then
                 If oCafCredenED.credenciadoGidED.veiculosVinculados.Length > 0 Then
-                    Dim veiculosGID As Object() = oCafCredenED.credenciadoGidED.veiculosVinculados
-                    prlVeicVinc.AddElemento(veiculosGID, True)
+                    prlVeicVinc.AddElemento(oCafCredenED.credenciadoGidED.veiculosVinculados, True)
                     prlVeicVinc.AjustaColunas()
                 End If
             End If
 
             If oCafCredenED.credenciadoGidED.veiculosDesvinculados Is Nothing = False Then
                 If oCafCredenED.credenciadoGidED.veiculosDesvinculados.Length > 0 Then
-                    Dim veiculosGID As Object() = oCafCredenED.credenciadoGidED.veiculosDesvinculados
-                    prlVeicDesvinc.AddElemento(veiculosGID, True)
+                    prlVeicDesvinc.AddElemento(oCafCredenED.credenciadoGidED.veiculosDesvinculados, True)
                     prlVeicDesvinc.AjustaColunas()
                 End If
             End If
